@@ -108,25 +108,22 @@ Public Class Form1
         Dim Diameter As Double = Double.Parse(Me.Diameter.Text)
         Dim Width As Double = Double.Parse(Me.Width.Text)
 
-        ' A downstream depth of 0 hides the downstream outputs and their labels, and nothing in
-        ' this class makes them visible again.
-        If B2 = 0 Then
-            TotalForce2.Visible = False
-            ActD2.Visible = False
-            PressureV2.Visible = False
-            PressurH2.Visible = False
-            Angle2.Visible = False
-            Totalpressure2.Visible = False
-            Distance2.Visible = False
-            Label21.Visible = False
-            Label24.Visible = False
-            Label23.Visible = False
-            Label22.Visible = False
-            Label20.Visible = False
-            Label19.Visible = False
-            Label18.Visible = False
-            Label14.Visible = False
-        End If
+        ' The downstream outputs and their labels are shown only when there is water downstream.
+        TotalForce2.Visible = B2 <> 0
+        ActD2.Visible = B2 <> 0
+        PressureV2.Visible = B2 <> 0
+        PressurH2.Visible = B2 <> 0
+        Angle2.Visible = B2 <> 0
+        Totalpressure2.Visible = B2 <> 0
+        Distance2.Visible = B2 <> 0
+        Label21.Visible = B2 <> 0
+        Label24.Visible = B2 <> 0
+        Label23.Visible = B2 <> 0
+        Label22.Visible = B2 <> 0
+        Label20.Visible = B2 <> 0
+        Label19.Visible = B2 <> 0
+        Label18.Visible = B2 <> 0
+        Label14.Visible = B2 <> 0
 
 
         'CircleArea (AO&OB1) 

@@ -6,6 +6,7 @@ Public Class Form1Tests
     Private Shared ReadOnly Inputs As String() = {"Diameter", "Width", "Depth1", "Depth2"}
     Private Shared ReadOnly Upstream As String() = {"TotalForce1", "ActD1", "PressureV1", "PressurH1", "Angle1", "Totalpressure1", "Distance1"}
     Private Shared ReadOnly Downstream As String() = {"TotalForce2", "ActD2", "PressureV2", "PressurH2", "Angle2", "Totalpressure2", "Distance2"}
+    Private Shared ReadOnly DownstreamLabels As String() = {"Label21", "Label24", "Label23", "Label22", "Label20", "Label19", "Label18", "Label14"}
     Private Shared ReadOnly Combined As String() = {"Totalpressure", "Angle", "Distance"}
 
     Private Shared Function Shown() As Form1
@@ -40,6 +41,22 @@ Public Class Form1Tests
             Assert.Equal({"0.45", "1.00", "38.29", "34.09", "48.32", "51.26", "1.25"}, Texts(form, Upstream))
             Assert.Equal({"0.34", "0.33", "9.30", "3.79", "67.85", "10.05", "0.43"}, Texts(form, Downstream))
             Assert.Equal({"56.42", "57.52", "1.34"}, Texts(form, Combined))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ZeroDownstreamDepthHidesDownstreamColumnUntilWaterReturns()
+        Using form As Form1 = Shown()
+            Compute(form, "2", "3", "2", "0")
+            For Each name As String In Downstream.Concat(DownstreamLabels)
+                Assert.False(form.Controls(name).Visible, name)
+            Next
+            Assert.Equal({"47.60", "60.60", "77.06"}, Texts(form, {"PressureV1", "PressurH1", "Totalpressure1"}))
+            Compute(form, "2", "3", "2", "0.5")
+            For Each name As String In Downstream.Concat(DownstreamLabels)
+                Assert.True(form.Controls(name).Visible, name)
+            Next
+            Assert.Equal("9.30", form.Controls("PressureV2").Text)
         End Using
     End Sub
 
