@@ -101,12 +101,15 @@ Public Class Form1
         Dim A2 As Double
         Dim B2 As Double
 
-        ' Double.Parse throws FormatException on blank or non-numeric text and uses the current
-        ' culture's decimal separator, so all four inputs must be filled before computing.
-        A2 = Double.Parse(Depth1.Text)
-        B2 = Double.Parse(Depth2.Text)
-        Dim Diameter As Double = Double.Parse(Me.Diameter.Text)
-        Dim Width As Double = Double.Parse(Me.Width.Text)
+        ' Double.TryParse uses the current culture's decimal separator. A blank or non-numeric
+        ' input shows a message and computes nothing.
+        Dim Diameter As Double
+        Dim Width As Double
+        If Not (Double.TryParse(Depth1.Text, A2) And Double.TryParse(Depth2.Text, B2) And
+                Double.TryParse(Me.Diameter.Text, Diameter) And Double.TryParse(Me.Width.Text, Width)) Then
+            MessageBox.Show("請輸入圓筒直徑,筒寬及水深")
+            Exit Sub
+        End If
 
         ' The downstream outputs and their labels are shown only when there is water downstream.
         TotalForce2.Visible = B2 <> 0
@@ -131,9 +134,9 @@ Public Class Form1
             r1 = 0
         End If
         If A2 = Diameter Then
-            r1 = 1 / 8 * pi * Diameter * Diameter
+            r1 = 1 / 8 * pi * Diameter * Diameter * Width
         End If
-        If A2 < Diameter & A2 >= Diameter / 2 Then
+        If A2 < Diameter And A2 >= Diameter / 2 Then
             y1 = (A2 - (Diameter / 2)) / (Diameter / 2)
             ' atan(y/sqrt(1-y²)) equals asin(y), so alpha1 = acos(y1). For D = 2 and depth 1.5, y1
             ' = 0.5 and alpha1 ≈ 1.047 rad. When y1 = 1 the square root is 0.
@@ -141,7 +144,7 @@ Public Class Form1
             m2 = pi - alpha1
             r1 = 1 / 8 * Diameter * Diameter * Width * m2 + 1 / 8 * Diameter * Diameter * Width * Math.Cos(alpha1) * Math.Sin(alpha1)
         End If
-        If A2 > 0 & A2 < Diameter / 2 Then
+        If A2 > 0 And A2 < Diameter / 2 Then
             y1 = (Diameter / 2 - A2) / (Diameter / 2)
             m2 = -Math.Atan(y1 / Math.Sqrt(1 - y1 * y1)) + pi / 2
             r1 = 1 / 8 * Diameter * Diameter * Width * m2 - 1 / 8 * Diameter * Diameter * Width * Math.Cos(m2) * Math.Sin(m2)
@@ -151,15 +154,15 @@ Public Class Form1
             r2 = 0
         End If
         If B2 = Diameter Then
-            r2 = 1 / 8 * pi * Diameter * Diameter
+            r2 = 1 / 8 * pi * Diameter * Diameter * Width
         End If
-        If B2 < Diameter & B2 >= Diameter / 2 Then
+        If B2 < Diameter And B2 >= Diameter / 2 Then
             y2 = (B2 - (Diameter / 2)) / (Diameter / 2)
             alpha2 = -Math.Atan(y2 / Math.Sqrt(1 - y2 * y2)) + pi / 2
             m2 = pi - alpha2
             r2 = 1 / 8 * Diameter * Diameter * Width * m2 + 1 / 8 * Diameter * Diameter * Width * Math.Cos(alpha2) * Math.Sin(alpha2)
         End If
-        If B2 > 0 & B2 < Diameter / 2 Then
+        If B2 > 0 And B2 < Diameter / 2 Then
             y2 = (Diameter / 2 - B2) / (Diameter / 2)
             m2 = -Math.Atan(y2 / Math.Sqrt(1 - y2 * y2)) + pi / 2
             r2 = 1 / 8 * Diameter * Diameter * Width * m2 - 1 / 8 * Diameter * Diameter * Width * Math.Cos(m2) * Math.Sin(m2)

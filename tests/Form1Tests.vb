@@ -41,6 +41,8 @@ Public Class Form1Tests
             Assert.Equal({"0.45", "1.00", "38.29", "34.09", "48.32", "51.26", "1.25"}, Texts(form, Upstream))
             Assert.Equal({"0.34", "0.33", "9.30", "3.79", "67.85", "10.05", "0.43"}, Texts(form, Downstream))
             Assert.Equal({"56.42", "57.52", "1.34"}, Texts(form, Combined))
+            Compute(form, "2", "3", "2", "2")
+            Assert.Equal("47.60", form.Controls("PressureV2").Text)
         End Using
     End Sub
 
@@ -72,9 +74,20 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub BlankInputThrowsFormatException()
-        Using form As Form1 = Shown()
-            Assert.Throws(Of FormatException)(Sub() Compute(form, "2", "", "1.5", "0.5"))
+    Public Sub BlankInputShowsMessageAndComputesNothing()
+        Using form As Form1 = Shown(), closer As New Timer() With {.Interval = 200}
+            ' Under Mono the message box is an open form; the timer counts and closes it.
+            Dim messages As Integer = 0
+            AddHandler closer.Tick, Sub()
+                                        For Each open As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f IsNot form).ToArray()
+                                            messages += 1
+                                            open.Close()
+                                        Next
+                                    End Sub
+            closer.Start()
+            Compute(form, "2", "", "1.5", "0.5")
+            Assert.Equal(1, messages)
+            Assert.All(Texts(form, Upstream), Sub(t As String) Assert.Equal("", t))
         End Using
     End Sub
 End Class
