@@ -70,7 +70,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
-        Dim pi As Double = 3.141592653589793
+        Dim pi As Double = Math.PI
         Dim r1 As Double
         Dim r2 As Double
         Dim y1 As Double
